@@ -155,10 +155,7 @@ Partial Public Class Form1
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "User ID=sa;Password=<password>;Data Source=sqlhost0.example;Tag with column collation when po" & _
-        "ssible=False;Initial Catalog=AlviRex_WELLGROW;Use Procedure for Prepare=1;Auto T" & _
-        "ranslate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=w" & _
-        "s1.example;Use Encryption for Data=False;Packet Size=4096"
+        Me.OleDbConnection1.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("Default").ConnectionString
         '
         'DataSet21
         '

@@ -21,19 +21,21 @@ Partial Public Class Form1
     ''' Each print handler reassigns this in every branch before building its report, so this
     ''' initial value never reaches a report from this class.
     ''' </summary>
-    Private ConStr As String = "User ID=sa;Password=<password>;Data Source=sqlhost0.example;Tag with column collation when possible=False;Initial Catalog=AlviRex_WELLGROW;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+    Private ConStr As String = ConfigurationManager.ConnectionStrings("Default").ConnectionString
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
-        ' The Else branch also catches the state where no site is checked, which happens after
-        ' unticking the checked box, so printing then uses the fourth site's database.
+        ' With no site ticked (after unticking the ticked box), printing asks for one.
         If CheckEdit1.Checked Then
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost1.example;Tag with column collation when possible=False;Initial Catalog=AlviRex;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            ConStr = ConfigurationManager.ConnectionStrings("Site1").ConnectionString
         ElseIf CheckEdit2.Checked Then
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost2.example;Tag with column collation when possible=False;Initial Catalog=AlviRex_WELLGROW;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            ConStr = ConfigurationManager.ConnectionStrings("Site2").ConnectionString
         ElseIf CheckEdit3.Checked Then
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost3.example;Tag with column collation when possible=False;Initial Catalog=AlviRex_BLANKING;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            ConStr = ConfigurationManager.ConnectionStrings("Site3").ConnectionString
+        ElseIf CheckEdit4.Checked Then
+            ConStr = ConfigurationManager.ConnectionStrings("Site4").ConnectionString
         Else
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost4.example;Tag with column collation when possible=False;Initial Catalog=AlviRex_NAVA;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            MessageBox.Show("กรุณาเลือกโรงงาน")
+            Exit Sub
         End If
         ' The range text is passed exactly as typed, and an empty or reversed range is not checked
         ' here.
@@ -67,13 +69,16 @@ Partial Public Class Form1
 
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
         If CheckEdit1.Checked Then
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost1.example;Tag with column collation when possible=False;Initial Catalog=AlviRex;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            ConStr = ConfigurationManager.ConnectionStrings("Site1").ConnectionString
         ElseIf CheckEdit2.Checked Then
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost2.example;Tag with column collation when possible=False;Initial Catalog=AlviRex_WELLGROW;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            ConStr = ConfigurationManager.ConnectionStrings("Site2").ConnectionString
         ElseIf CheckEdit3.Checked Then
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost3.example;Tag with column collation when possible=False;Initial Catalog=AlviRex_BLANKING;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            ConStr = ConfigurationManager.ConnectionStrings("Site3").ConnectionString
+        ElseIf CheckEdit4.Checked Then
+            ConStr = ConfigurationManager.ConnectionStrings("Site4").ConnectionString
         Else
-            ConStr = "User ID=sa;Password=<password>;Data Source=sqlhost4.example;Tag with column collation when possible=False;Initial Catalog=AlviRex_NAVA;Use Procedure for Prepare=1;Auto Translate=True;Persist Security Info=False;Provider=""SQLOLEDB.1"";Workstation ID=ws1.example;Use Encryption for Data=False;Packet Size=4096"
+            MessageBox.Show("กรุณาเลือกโรงงาน")
+            Exit Sub
         End If
         Dim r As New MCCard(MatNoFrom.Text, MatNoTo.Text, ConStr)
         r.ShowPreview()
@@ -122,14 +127,17 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton5.Click
         If CheckEdit1.Checked Then
-            ConStr = "workstation id=ws2.example;packet size=4096;user id=sa;password=<password>;data source=sqlhost1.example;persist security info=False;initial catalog=AlviRex"
+            ConStr = ConfigurationManager.ConnectionStrings("Site1Sql").ConnectionString
 
         ElseIf CheckEdit2.Checked Then
-            ConStr = "workstation id=ws2.example;packet size=4096;user id=sa;password=<password>;data source=sqlhost2.example;persist security info=False;initial catalog=AlviRex_WELLGROW"
+            ConStr = ConfigurationManager.ConnectionStrings("Site2Sql").ConnectionString
         ElseIf CheckEdit3.Checked Then
-            ConStr = "workstation id=ws2.example;packet size=4096;user id=sa;password=<password>;data source=sqlhost3.example;persist security info=False;initial catalog=AlviRex_BLANKING"
+            ConStr = ConfigurationManager.ConnectionStrings("Site3Sql").ConnectionString
+        ElseIf CheckEdit4.Checked Then
+            ConStr = ConfigurationManager.ConnectionStrings("Site4Sql").ConnectionString
         Else
-            ConStr = "workstation id=ws2.example;packet size=4096;user id=sa;password=<password>;data source=sqlhost4.example;persist security info=False;initial catalog=AlviRex_NAVA"
+            MessageBox.Show("กรุณาเลือกโรงงาน")
+            Exit Sub
         End If
         Dim r As New PackingCard18(PackNoFrom.Text, PackNoTo.Text, ConStr)
         r.ShowPreview()

@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Stand-in for the four sites' SQL Server hosts: starts MariaDB on loopback, points the host names
-# that the code names at 127.0.0.1, makes login sa with the code's password text and loads
+# that the settings name at 127.0.0.1, makes login sa with the settings' password text and loads
 # src/schema.sql into each site's catalog. Safe to run again.
 set -e
 cd "$(dirname "$0")/.."

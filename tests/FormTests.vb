@@ -55,7 +55,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub TickingASiteClearsTheOthersAndNoTickPrintsTheFourthSite()
+    Public Sub TickingASiteClearsTheOthersAndPrintsFromIt()
         Seed("CS_PACK", "PACK_NO", "CUST_NAME", "AlviRex_NAVA", "NAVA", "N", 1)
         Seed("CS_PACK", "PACK_NO", "CUST_NAME", "AlviRex", "SAMRONG", "N", 1)
         Using f As New Form1
@@ -65,7 +65,6 @@ Public Class FormTests
                 box.Checked = True
                 Assert.Equal({box}, boxes.Where(Function(b) b.Checked))
             Next
-            f.CheckEdit4.Checked = False
             f.PackNoFrom.Text = "N-1"
             f.PackNoTo.Text = "N-1"
             Assert.Equal({"N-1/NAVA"}, Cards(Print(f.SimpleButton1), "PACK_NO", "CUST_NAME"))
